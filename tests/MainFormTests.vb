@@ -90,7 +90,7 @@ Public Class MainFormTests
 
     <Fact>
     Sub Menue_Hilfe_Quelltext_zeigt_die_gewaehlte_Codedatei()
-        hauptfenster.QuelltextToolStripMenuItemClick(Nothing, EventArgs.Empty)
+        Assert.Empty(Bedienen(Sub() hauptfenster.QuelltextToolStripMenuItemClick(Nothing, EventArgs.Empty)))
         Dim fenster = Offen(Of quelltext)()
         Dim text = Feld(Of TextBox)(fenster, "tb_quelltext")
         Assert.StartsWith("Public Partial Class MainForm", text.Text)
