@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Text
-
 ''' <summary>
 ''' The file, clipboard and reset buttons are the same code in the three working windows.
 ''' </summary>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' WinForms under Mono crashes when tests run on several threads.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
