@@ -37,7 +37,11 @@ Public Partial Class MainForm
 	Sub Bn_textdatei_einlesenClick(sender As Object, e As EventArgs)
 		If tb_URL.Text <> "" And tb_URL.Text <> "Falls eine Textdatei eingelesen werden soll, bitte zuerst eine Datei auswählen" Then
 			' Read and overwrite both use the system ANSI code page, so the encoding round-trips.
-			tb_eingabe.Text = IO.File.ReadAllText(Me.tb_URL.Text, System.Text.Encoding.Default)
+			Try
+				tb_eingabe.Text = IO.File.ReadAllText(Me.tb_URL.Text, System.Text.Encoding.Default)
+			Catch
+				MessageBox.Show("Datei konnte nicht eingelesen werden")
+			End Try
 		Else
 			MsgBox("Bitte zuerst eine Datei auswählen", , "Verszählung umwandeln in theWord-Format")
 		End If
@@ -67,8 +71,11 @@ Public Partial Class MainForm
 			tb_ausgabe.Text = ""
 		End If
 		
-		Dim i As Integer, current_buchnummer As Integer, current_kapitelnummer As Integer, j As Integer, k As Integer, neuer_text As String, spaltenumbruchs_position As Integer
+		Dim i As Integer, current_buchnummer As Integer, current_kapitelnummer As Integer, j As Integer, k As Integer, neuer_text As String = "", spaltenumbruchs_position As Integer
 		Dim vers_text As String
+		If tb_ausgabe.Text <> "" And Not tb_ausgabe.Text.EndsWith(vbLf) Then 'ohne Leeren beginnt der neue Durchlauf auf einer neuen Zeile
+			neuer_text = vbNewLine
+		End If
 		' Automatic mode starts from the numbers left in the spinners by the previous run.
 		current_buchnummer = CInt(numericUpDown_buchnummer.Value)
 		current_kapitelnummer = CInt(numericUpDown_kapitelnummer.Value)
@@ -171,7 +178,7 @@ Public Partial Class MainForm
 		' Appends, so without the clear option, runs accumulate.
 		tb_ausgabe.AppendText(neuer_text)
 		
-		If chkb_direkt_in_zwischenablage_kopieren.Checked Then 'kopiert evtl. den neuen text direkt in die Zwischenablage
+		If chkb_direkt_in_zwischenablage_kopieren.Checked And tb_ausgabe.Text <> "" Then 'kopiert evtl. den neuen text direkt in die Zwischenablage
 			My.Computer.Clipboard.SetText(tb_ausgabe.Text)
 		End If
 		
@@ -196,7 +203,9 @@ Public Partial Class MainForm
 	End Sub
 	
 	Sub Bn_datei_ueberschreibenClick(sender As Object, e As EventArgs)
-		If tb_URL.Text <> "" And tb_URL.Text <> "Falls eine Textdatei eingelesen werden soll, bitte zuerst eine Datei auswählen" Then
+		If tb_ausgabe.Text = "" Then
+			MessageBox.Show("Bitte zuerst etwas in die Ausgabetextbox einfüllen")
+		ElseIf tb_URL.Text <> "" And tb_URL.Text <> "Falls eine Textdatei eingelesen werden soll, bitte zuerst eine Datei auswählen" Then
 			Try
 				IO.File.WriteAllText(Me.tb_URL.Text, tb_ausgabe.Text, System.Text.Encoding.Default)
 				MessageBox.Show("Datei wurde gespeichert/überschrieben")

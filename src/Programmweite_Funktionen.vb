@@ -11,8 +11,9 @@ Public Class Programmweite_Funktionen
 		Try
 			Dim assembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
 			Dim resourceStream As Stream = assembly.GetManifestResourceStream(assembly.GetName().Name + "." + dateiname)
-			Dim sr As New StreamReader(resourceStream)
-			lese_eingebettete_textdatei = sr.ReadToEnd()
+			Using sr As New StreamReader(resourceStream)
+				lese_eingebettete_textdatei = sr.ReadToEnd()
+			End Using
 		Catch ex As Exception
 			MsgBox("Datei " + dateiname + " konnte nicht geöffnet werden")
 		End Try

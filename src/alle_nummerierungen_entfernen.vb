@@ -20,7 +20,11 @@ Partial Public Class alle_nummerierungen_entfernen
            If (tb_URL.Text <> "") And (tb_URL.Text <> "Falls eine Textdatei eingelesen werden soll, bitte zuerst eine Datei auswählen") Then
                ' Encoding.Default is the system ANSI code page; overwriting uses the same
                ' encoding, so the file is written back the way it was read.
-               tb_eingabe.Text = System.IO.File.ReadAllText(tb_URL.Text, System.Text.Encoding.Default)
+               Try
+                   tb_eingabe.Text = System.IO.File.ReadAllText(tb_URL.Text, System.Text.Encoding.Default)
+               Catch
+                   MessageBox.Show("Datei konnte nicht eingelesen werden")
+               End Try
            Else
                MsgBox("Bitte zuerst eine Datei auswählen", , ".ont-Datei bereinigen")
 
@@ -112,7 +116,9 @@ Partial Public Class alle_nummerierungen_entfernen
        End Sub
 
        Sub Bn_datei_ueberschreibenClick(sender As Object, e As EventArgs)
-           If (tb_URL.Text <> "") And (tb_URL.Text <> "Falls eine Textdatei eingelesen werden soll, bitte zuerst eine Datei auswählen") Then
+           If tb_ausgabe.Text = "" Then
+               MessageBox.Show("Bitte zuerst etwas in die Ausgabetextbox einfüllen")
+           ElseIf (tb_URL.Text <> "") And (tb_URL.Text <> "Falls eine Textdatei eingelesen werden soll, bitte zuerst eine Datei auswählen") Then
                Try
                    ' Any write error is caught and only reported by a message.
                    System.IO.File.WriteAllText(tb_URL.Text, tb_ausgabe.Text, System.Text.Encoding.Default)

@@ -19,7 +19,11 @@ Public Partial Class ont_bereinigen
 		If (Not tb_URL.Text = "") And (Not tb_URL.Text = "Falls eine Textdatei eingelesen werden soll, bitte zuerst eine Datei auswählen") Then
 			' Encoding.Default is the system ANSI code page. Saving uses the same encoding, so
 			' untouched characters keep their bytes.
-			Me.tb_eingabe.Text = File.ReadAllText(tb_URL.Text, Encoding.Default)
+			Try
+				Me.tb_eingabe.Text = File.ReadAllText(tb_URL.Text, Encoding.Default)
+			Catch
+				MessageBox.Show("Datei konnte nicht eingelesen werden")
+			End Try
 		Else
 			MsgBox("Bitte zuerst eine Datei auswählen", MsgBoxStyle.OkOnly, ".ont-Datei bereinigen")
 		End If
@@ -38,8 +42,8 @@ Public Partial Class ont_bereinigen
 		Dim theword_zusammenfassung As String
 		Dim theword_definition As String
 		Dim text_links_umlaut As String
-		' Starts as Nothing, which & treats as an empty string.
-		Dim ergebnistext As String
+		' Starts empty, so a run without output appends "" and not Nothing.
+		Dim ergebnistext As String = ""
 		If (Not tb_eingabe.Text = "") Then
 			Dim alleeinzelnenlinien() As String
 			alleeinzelnenlinien = tb_eingabe.Lines
@@ -98,13 +102,9 @@ Public Partial Class ont_bereinigen
 						End If
 					ElseIf position_erstes_größeres_zeichen = -1 Then
 						If Not i = alleeinzelnenlinien.Length - 1 Then
-							If Not chkb_leerzeilen_entfernen.Checked Then
-								ergebnistext &= linie & Chr(13) & Chr(10)
-							End If
+							ergebnistext &= linie & Chr(13) & Chr(10)
 						Else
-							If Not chkb_leerzeilen_entfernen.Checked Then
-								ergebnistext &= linie
-							End If
+							ergebnistext &= linie
 						End If
 					End If
 					
@@ -141,7 +141,9 @@ Public Partial Class ont_bereinigen
 	End Sub
 	
 	Sub Bn_datei_ueberschreibenClick(sender As Object, e As EventArgs)
-		If (Not tb_URL.Text = "") And (Not tb_URL.Text = "Falls eine Textdatei eingelesen werden soll, bitte zuerst eine Datei auswählen") Then
+		If tb_ausgabe.Text = "" Then
+			MessageBox.Show("Bitte zuerst etwas in die Ausgabetextbox einfüllen")
+		ElseIf (Not tb_URL.Text = "") And (Not tb_URL.Text = "Falls eine Textdatei eingelesen werden soll, bitte zuerst eine Datei auswählen") Then
 			Try
 				File.WriteAllText(Me.tb_URL.Text, Me.tb_ausgabe.Text, Encoding.Default)
 				MessageBox.Show("Datei wurde gespeichert/überschrieben")

@@ -25,6 +25,8 @@ Public Class DateiKnoepfeTests
             Dim datei = Path.Combine(ordner, "ein.txt")
             File.WriteAllText(datei, "1. Am Anfang", Encoding.Default)
 
+            Dim ausgabe = Feld(Of TextBox)(f, "tb_ausgabe")
+            ausgabe.Text = "<RX 1.1.1>Am Anfang"
             Assert.Equal({"Bitte zuerst eine Datei auswählen"}, Bedienen(Sub() fenster.Bn_textdatei_einlesenClick(Nothing, EventArgs.Empty)))
             Assert.Equal({"Datei konnte nicht überschrieben werden, da keine Datei ausgewählt worden ist"}, Bedienen(Sub() fenster.Bn_datei_ueberschreibenClick(Nothing, EventArgs.Empty)))
 
@@ -33,7 +35,11 @@ Public Class DateiKnoepfeTests
             fenster.Bn_textdatei_einlesenClick(Nothing, EventArgs.Empty)
             Assert.Equal("1. Am Anfang", Feld(Of TextBox)(f, "tb_eingabe").Text)
 
-            Feld(Of TextBox)(f, "tb_ausgabe").Text = "<RX 1.1.1>Am Anfang"
+            ausgabe.Text = ""
+            Assert.Equal({"Bitte zuerst etwas in die Ausgabetextbox einfüllen"}, Bedienen(Sub() fenster.Bn_datei_ueberschreibenClick(Nothing, EventArgs.Empty)))
+            Assert.Equal("1. Am Anfang", File.ReadAllText(datei, Encoding.Default))
+
+            ausgabe.Text = "<RX 1.1.1>Am Anfang"
             Assert.Equal({"Datei wurde gespeichert/überschrieben"}, Bedienen(Sub() fenster.Bn_datei_ueberschreibenClick(Nothing, EventArgs.Empty)))
             Assert.Equal("<RX 1.1.1>Am Anfang", File.ReadAllText(datei, Encoding.Default))
 

@@ -58,8 +58,11 @@ Public Class MainFormTests
         Feld(Of CheckBox)(hauptfenster, "chkb_direkt_in_zwischenablage_kopieren").Checked = True
         Durcharbeiten(hauptfenster, "1. a")
         Durcharbeiten(hauptfenster, "2. b")
-        Assert.Equal("<RX 0.0.1>a<RX 0.0.2>b", Ausgabe().Text)
+        Assert.Equal("<RX 0.0.1>a" & vbNewLine & "<RX 0.0.2>b", Ausgabe().Text)
         Assert.Equal(Ausgabe().Text, Clipboard.GetText())
+        Feld(Of CheckBox)(hauptfenster, "chkb_ausgabe_zu_beginn_leeren").Checked = True
+        Durcharbeiten(hauptfenster, "::1.1")
+        Assert.Equal("", Ausgabe().Text)
     End Sub
 
     <Fact>

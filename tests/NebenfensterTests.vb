@@ -15,12 +15,14 @@ Public Class NebenfensterTests
     End Sub
 
     <Fact>
-    Sub Ont_bereinigen_Leerzeilen_entfernen_laesst_auch_Zeilen_ohne_Marke_weg()
+    Sub Ont_bereinigen_Leerzeilen_entfernen_behaelt_Zeilen_ohne_Marke()
         hauptfenster.OntBereinigenToolStripMenuItemClick(Nothing, EventArgs.Empty)
         Dim fenster = Offen(Of ont_bereinigen)()
         Feld(Of CheckBox)(fenster, "chkb_leerzeilen_entfernen").Checked = True
         Durcharbeiten(fenster, ont_text)
-        Assert.Equal("<RX 1.1.1>a" & vbCrLf & "<RX 1.1.2>b" & vbCrLf & "<RX 1.1.3>", Feld(Of TextBox)(fenster, "tb_ausgabe").Text)
+        Assert.Equal("<RX 1.1.1>a" & vbCrLf & "<RX 1.1.2>b" & vbCrLf & "ohne Marke" & vbCrLf & "<RX 1.1.3>", Feld(Of TextBox)(fenster, "tb_ausgabe").Text)
+        Durcharbeiten(fenster, vbCrLf)
+        Assert.Equal("", Feld(Of TextBox)(fenster, "tb_ausgabe").Text)
     End Sub
 
     <Fact>
