@@ -61,7 +61,7 @@ Public Partial Class ont_bereinigen
 				If linie = "" Then
 					If Not chkb_leerzeilen_entfernen.Checked Then
 						If i < alleeinzelnenlinien.Length - 1 Then
-							ergebnistext &= Chr(13) & Chr(10)
+							ergebnistext &= vbCrLf
 						End If
 					End If
 				Else
@@ -96,13 +96,13 @@ Public Partial Class ont_bereinigen
 						text_links_umlaut = theword_zusammenfassung & theword_zusammenfassung_leerzeichen & theword_definition
 						' Line breaks go only between lines, so the result has no trailing CRLF.
 						If i < alleeinzelnenlinien.Length - 1 Then
-							ergebnistext &= text_links_umlaut & Chr(13) & Chr(10)
+							ergebnistext &= text_links_umlaut & vbCrLf
 						Else
 							ergebnistext &= text_links_umlaut
 						End If
 					ElseIf position_erstes_größeres_zeichen = -1 Then
 						If Not i = alleeinzelnenlinien.Length - 1 Then
-							ergebnistext &= linie & Chr(13) & Chr(10)
+							ergebnistext &= linie & vbCrLf
 						Else
 							ergebnistext &= linie
 						End If
