@@ -35,13 +35,13 @@ Public Partial Class ont_bereinigen
 	''' </summary>
 	Sub Bn_durcharbeitenClick(sender As Object, e As EventArgs)
 		Dim i, i2 As Integer
-		Dim hatgleicheleerzeichen As Boolean
-		Dim theword_zusammenfassung_leerzeichen As String
+		Dim hat_weitere_leerzeichen As Boolean
+		Dim leerzeichen_nach_marke As String
 		Dim position_erstes_größeres_zeichen As Integer
 		Dim linie As String
-		Dim theword_zusammenfassung As String
-		Dim theword_definition As String
-		Dim text_links_umlaut As String
+		Dim theword_marke As String
+		Dim verstext As String
+		Dim bereinigte_linie As String
 		' Starts empty, so a run without output appends "" and not Nothing.
 		Dim ergebnistext As String = ""
 		If (Not tb_eingabe.Text = "") Then
@@ -49,9 +49,9 @@ Public Partial Class ont_bereinigen
 			alleeinzelnenlinien = tb_eingabe.Lines
 			tb_ausgabe.Text = ""
 			If rb_kein_leerzeichen.Checked Then
-				theword_zusammenfassung_leerzeichen = ""
+				leerzeichen_nach_marke = ""
 			ElseIf rb_ein_leerzeichen.Checked Then
-				theword_zusammenfassung_leerzeichen = " "
+				leerzeichen_nach_marke = " "
 			End If
 			For i = 0 To alleeinzelnenlinien.Length - 1
 				
@@ -66,11 +66,11 @@ Public Partial Class ont_bereinigen
 					End If
 				Else
 					If Not position_erstes_größeres_zeichen = -1 Then
-						theword_zusammenfassung = linie.Substring(0, position_erstes_größeres_zeichen + 1)
+						theword_marke = linie.Substring(0, position_erstes_größeres_zeichen + 1)
 						' With no space after ">", the rest is kept unchanged, so the one-space
 						' option inserts a space.
 						If linie.Length = position_erstes_größeres_zeichen + 1 OrElse Not linie.Substring(position_erstes_größeres_zeichen + 1, 1) = " " Then
-							theword_definition = linie.Substring(position_erstes_größeres_zeichen + 1, linie.Length - (position_erstes_größeres_zeichen + 1))
+							verstext = linie.Substring(position_erstes_größeres_zeichen + 1, linie.Length - (position_erstes_größeres_zeichen + 1))
 						Else
 							' i2 ends as the number of spaces after ">". For example, in "<RX
 							' 1.2.3>   Text" the ">" is at 9 and three spaces follow, so i2 = 3
@@ -79,26 +79,26 @@ Public Partial Class ont_bereinigen
 							' The length test comes first so Substring never reads past the end of
 							' the line.
 							If position_erstes_größeres_zeichen + (i2 + 1) < linie.Length AndAlso linie.Substring(position_erstes_größeres_zeichen + (i2 + 1), 1) = " " Then
-								hatgleicheleerzeichen = True
+								hat_weitere_leerzeichen = True
 							Else
-								hatgleicheleerzeichen = False
+								hat_weitere_leerzeichen = False
 							End If
-							While hatgleicheleerzeichen
+							While hat_weitere_leerzeichen
 								i2 += 1
 								If position_erstes_größeres_zeichen + (i2 + 1) < linie.Length AndAlso linie.Substring(position_erstes_größeres_zeichen + (i2 + 1), 1) = " " Then
-									hatgleicheleerzeichen = True
+									hat_weitere_leerzeichen = True
 								Else
-									hatgleicheleerzeichen = False
+									hat_weitere_leerzeichen = False
 								End If
 							End While
-							theword_definition = linie.Substring(position_erstes_größeres_zeichen + (i2 + 1), linie.Length - (position_erstes_größeres_zeichen + (i2 + 1)))
+							verstext = linie.Substring(position_erstes_größeres_zeichen + (i2 + 1), linie.Length - (position_erstes_größeres_zeichen + (i2 + 1)))
 						End If
-						text_links_umlaut = theword_zusammenfassung & theword_zusammenfassung_leerzeichen & theword_definition
+						bereinigte_linie = theword_marke & leerzeichen_nach_marke & verstext
 						' Line breaks go only between lines, so the result has no trailing CRLF.
 						If i < alleeinzelnenlinien.Length - 1 Then
-							ergebnistext &= text_links_umlaut & vbCrLf
+							ergebnistext &= bereinigte_linie & vbCrLf
 						Else
-							ergebnistext &= text_links_umlaut
+							ergebnistext &= bereinigte_linie
 						End If
 					ElseIf position_erstes_größeres_zeichen = -1 Then
 						If Not i = alleeinzelnenlinien.Length - 1 Then
