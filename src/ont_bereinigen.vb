@@ -136,7 +136,7 @@ Public Partial Class ont_bereinigen
 			MsgBox("Bitte zuerst etwas in die Ausgabetextbox einfüllen", MsgBoxStyle.OkOnly, ".ont-Datei bereinigen")
 		Else
 			My.Computer.Clipboard.SetText(tb_ausgabe.Text)
-			Windows.Forms.MessageBox.Show("Text wurde in Zwischenablage kopiert")
+			MessageBox.Show("Text wurde in Zwischenablage kopiert")
 		End If
 	End Sub
 	
