@@ -71,7 +71,7 @@ Public Partial Class MainForm
 			tb_ausgabe.Text = ""
 		End If
 		
-		Dim i As Integer, current_buchnummer As Integer, current_kapitelnummer As Integer, j As Integer, k As Integer, neuer_text As String = "", spaltenumbruchs_position As Integer
+		Dim i As Integer, current_buchnummer As Integer, current_kapitelnummer As Integer, j As Integer, k As Integer, neuer_text As String = "", punkt_position As Integer
 		Dim vers_text As String
 		If tb_ausgabe.Text <> "" And Not tb_ausgabe.Text.EndsWith(vbLf) Then 'ohne Leeren beginnt der neue Durchlauf auf einer neuen Zeile
 			neuer_text = vbNewLine
@@ -99,14 +99,14 @@ Public Partial Class MainForm
 				If current_line.StartsWith("::") = True And rb_automatische_erkennung_buch_kapitelnummerierung.Checked = True Then 'erkennt automatisch die Buchnr.+Kapitelnr. - nur, wenn dies gewünscht ist
 					'Kapitel und Buchnummer erkennen und ändern (gegebenenfalls auch die numericUpDowns anpassen)
 					Try
-						spaltenumbruchs_position = current_line.IndexOf(".")
+						punkt_position = current_line.IndexOf(".")
 						' A header like "::46.1" has its dot at 4, so the book is Substring(2, 2)
 						' = 46 and the chapter is everything after the dot = 1.
-						current_buchnummer = CInt(current_line.Substring(2, spaltenumbruchs_position - 2))
+						current_buchnummer = CInt(current_line.Substring(2, punkt_position - 2))
 						' The spinners accept 0 to 1000. A value outside that range throws here
 						' and ends in the same dialog as a missing dot.
 						numericUpDown_buchnummer.Value = current_buchnummer
-						current_kapitelnummer = CInt(current_line.Substring(spaltenumbruchs_position + 1, current_line.Length - 1 - spaltenumbruchs_position))
+						current_kapitelnummer = CInt(current_line.Substring(punkt_position + 1, current_line.Length - 1 - punkt_position))
 						numericUpDown_kapitelnummer.Value = current_kapitelnummer
 					Catch
 						' OK numbers the following verses as 0.0 until the next header line.
@@ -124,27 +124,27 @@ Public Partial Class MainForm
 				Else 
 					Try 'Falls es kein Kapitelüberschrift ist, erkennt er die Versnummer
 						
-						spaltenumbruchs_position = current_line.IndexOf(".")
-						k = CInt(current_line.Substring(0, spaltenumbruchs_position))
+						punkt_position = current_line.IndexOf(".")
+						k = CInt(current_line.Substring(0, punkt_position))
 						j = 0
 						' Counts the spaces after the verse dot. For "25.  Denn" the dot is at 2
 						' and j ends at 2.
-						While current_line.Substring(spaltenumbruchs_position + 1 + j, 1) = " " 'falls es zusätzliche Leerschläge nach dem Punkt hat, folge ihnen mit j
+						While current_line.Substring(punkt_position + 1 + j, 1) = " " 'falls es zusätzliche Leerschläge nach dem Punkt hat, folge ihnen mit j
 							j += 1
 						End While
 						
 						' These strings must match the combo box items exactly, or no branch
 						' removes the space.
 						If combobox_leerschlag.SelectedItem = "Leerschlag bei allen Versen weglassen" Or (k = 1 And combobox_leerschlag.SelectedItem = "automatisch Leerschlag nur bei Vers 1 weglassen") Then 'Lässt je nach case den leerschlag weg
-							vers_text = current_line.Substring(spaltenumbruchs_position + j + 1, tb_eingabe.Lines(i).Length - spaltenumbruchs_position - j - 1) 'ohne leerschlag
+							vers_text = current_line.Substring(punkt_position + j + 1, tb_eingabe.Lines(i).Length - punkt_position - j - 1) 'ohne leerschlag
 						Else
 							If j > 0 Then
 								' Starts at the last space, so exactly one space is kept. With dot
 								' 2 and j 2 this gives " Denn".
-								vers_text = current_line.Substring(spaltenumbruchs_position + j, tb_eingabe.Lines(i).Length - spaltenumbruchs_position - j) 'mit leerschlag, falls nutzer diesen füllt
+								vers_text = current_line.Substring(punkt_position + j, tb_eingabe.Lines(i).Length - punkt_position - j) 'mit leerschlag, falls nutzer diesen füllt
 							Else
 								' The line has no space after the dot, so one is added.
-								vers_text = " " & current_line.Substring(spaltenumbruchs_position + j + 1, tb_eingabe.Lines(i).Length - spaltenumbruchs_position - j - 1) 'mit leerschlag, selbst hinzufügen
+								vers_text = " " & current_line.Substring(punkt_position + j + 1, tb_eingabe.Lines(i).Length - punkt_position - j - 1) 'mit leerschlag, selbst hinzufügen
 							End If
 						End If
 						
