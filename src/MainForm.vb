@@ -151,9 +151,9 @@ Public Partial Class MainForm
 						' The last line gets no line break, so the output does not end with an
 						' empty line.
 						If i < lines.Length - 1 Then 'fügt einen zeilenumbruch ein, falls dies nicht die letzte Zeile ist
-							neuer_text = neuer_text & "<RX " & CStr(current_buchnummer) & "." & CStr(current_kapitelnummer) & "." & CStr(k) & ">" & vers_text & vbNewLine 'fügt den Neuen Vers ein
+							neuer_text = neuer_text & "<RX " & current_buchnummer & "." & current_kapitelnummer & "." & k & ">" & vers_text & vbNewLine 'fügt den Neuen Vers ein
 						Else
-							neuer_text = neuer_text & "<RX " & CStr(current_buchnummer) & "." & CStr(current_kapitelnummer) & "." & CStr(k) & ">" & vers_text 'fügt den Neuen Vers ein
+							neuer_text = neuer_text & "<RX " & current_buchnummer & "." & current_kapitelnummer & "." & k & ">" & vers_text 'fügt den Neuen Vers ein
 						End If
 					Catch mess As SystemException
 						MessageBox.Show("Programmdurchlauf nicht möglich, Fehler bei der Eingabesyntax - wahrscheinlich wurde ein Punkt vergessen", mess.Message)
