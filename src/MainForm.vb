@@ -136,15 +136,15 @@ Public Partial Class MainForm
 						' These strings must match the combo box items exactly, or no branch
 						' removes the space.
 						If combobox_leerschlag.SelectedItem = "Leerschlag bei allen Versen weglassen" Or (k = 1 And combobox_leerschlag.SelectedItem = "automatisch Leerschlag nur bei Vers 1 weglassen") Then 'Lässt je nach case den leerschlag weg
-							vers_text = current_line.Substring(punkt_position + j + 1, tb_eingabe.Lines(i).Length - punkt_position - j - 1) 'ohne leerschlag
+							vers_text = current_line.Substring(punkt_position + j + 1, current_line.Length - punkt_position - j - 1) 'ohne leerschlag
 						Else
 							If j > 0 Then
 								' Starts at the last space, so exactly one space is kept. With dot
 								' 2 and j 2 this gives " Denn".
-								vers_text = current_line.Substring(punkt_position + j, tb_eingabe.Lines(i).Length - punkt_position - j) 'mit leerschlag, falls nutzer diesen füllt
+								vers_text = current_line.Substring(punkt_position + j, current_line.Length - punkt_position - j) 'mit leerschlag, falls nutzer diesen füllt
 							Else
 								' The line has no space after the dot, so one is added.
-								vers_text = " " & current_line.Substring(punkt_position + j + 1, tb_eingabe.Lines(i).Length - punkt_position - j - 1) 'mit leerschlag, selbst hinzufügen
+								vers_text = " " & current_line.Substring(punkt_position + j + 1, current_line.Length - punkt_position - j - 1) 'mit leerschlag, selbst hinzufügen
 							End If
 						End If
 						
