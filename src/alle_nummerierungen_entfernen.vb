@@ -72,17 +72,13 @@ Partial Public Class alle_nummerierungen_entfernen
                            gesamte_ausgabe &= ersetzter_vers
 
                        End If
-                       'Fortschritt in Prozent
-                       If string_array.Length <> 1 Then
-                           ' Spreads the lines over 0–100: with 5 lines, index 2 gives 2 * 25 =
-                           ' 50 and the last index gives 100. A single line is skipped because n
-                           ' - 1 would be zero.
-                           progressbar.Value = aktueller_zaehler * (100 / (string_array.Length - 1))
-                       End If
 
                    End If
                    'Fortschritt in Prozent
                    If string_array.Length <> 1 Then
+                       ' Spreads the lines over 0–100: with 5 lines, index 2 gives 2 * 25 =
+                       ' 50 and the last index gives 100. A single line is skipped because n
+                       ' - 1 would be zero.
                        progressbar.Value = aktueller_zaehler * (100 / (string_array.Length - 1))
                    End If
                Next
