@@ -37,7 +37,7 @@ Public Class Programmweite_Funktionen
 	''' FeldTyp must be "textbox" or "label"; any other value, or cancelling the dialog, changes
 	''' nothing.
 	''' </summary>
-	Public Shared Function datei_auswaehlen(Name_des_Feldes_fuer_URL As String , FeldTyp As String, aktuelle_Instanz As Form )
+	Public Shared Sub datei_auswaehlen(Name_des_Feldes_fuer_URL As String , FeldTyp As String, aktuelle_Instanz As Form )
 		
 		Using OpenSource As New OpenFileDialog()
 			With OpenSource
@@ -54,13 +54,13 @@ Public Class Programmweite_Funktionen
 				End If
 			End With
 		End Using
-	End Function
+	End Sub
 	
 	''' <summary>
 	''' Saves the named control's text in the system ANSI code page, matching how files are read.
 	''' Write errors are shown as a message, not raised.
 	''' </summary>
-	Public Shared Function datei_auswaehlen_und_feldinhalt_in_datei_speichern(Name_des_Feldes_mit_Inhalt_fuer_Datei As String, FeldTyp As String, aktuelle_Instanz As Form)
+	Public Shared Sub datei_auswaehlen_und_feldinhalt_in_datei_speichern(Name_des_Feldes_mit_Inhalt_fuer_Datei As String, FeldTyp As String, aktuelle_Instanz As Form)
 		
 		Using SaveSource As New SaveFileDialog()
 			With SaveSource
@@ -85,7 +85,7 @@ Public Class Programmweite_Funktionen
 				End If
 			End With
 		End Using
-	End Function
+	End Sub
 	
 	
 End Class
