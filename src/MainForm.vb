@@ -71,7 +71,7 @@ Public Partial Class MainForm
 			tb_ausgabe.Text = ""
 		End If
 		
-		Dim i As Integer, current_buchnummer As Integer, current_kapitelnummer As Integer, j As Integer, k As Integer, neuer_text As String = "", punkt_position As Integer
+		Dim i As Integer, current_buchnummer As Integer, current_kapitelnummer As Integer, j As Integer, current_versnummer As Integer, neuer_text As String = "", punkt_position As Integer
 		Dim vers_text As String
 		If tb_ausgabe.Text <> "" And Not tb_ausgabe.Text.EndsWith(vbLf) Then 'ohne Leeren beginnt der neue Durchlauf auf einer neuen Zeile
 			neuer_text = vbNewLine
@@ -125,7 +125,7 @@ Public Partial Class MainForm
 					Try 'Falls es kein Kapitelüberschrift ist, erkennt er die Versnummer
 						
 						punkt_position = current_line.IndexOf(".")
-						k = CInt(current_line.Substring(0, punkt_position))
+						current_versnummer = CInt(current_line.Substring(0, punkt_position))
 						j = 0
 						' Counts the spaces after the verse dot. For "25.  Denn" the dot is at 2
 						' and j ends at 2.
@@ -135,7 +135,7 @@ Public Partial Class MainForm
 						
 						' These strings must match the combo box items exactly, or no branch
 						' removes the space.
-						If combobox_leerschlag.SelectedItem = "Leerschlag bei allen Versen weglassen" Or (k = 1 And combobox_leerschlag.SelectedItem = "automatisch Leerschlag nur bei Vers 1 weglassen") Then 'Lässt je nach case den leerschlag weg
+						If combobox_leerschlag.SelectedItem = "Leerschlag bei allen Versen weglassen" Or (current_versnummer = 1 And combobox_leerschlag.SelectedItem = "automatisch Leerschlag nur bei Vers 1 weglassen") Then 'Lässt je nach case den leerschlag weg
 							vers_text = current_line.Substring(punkt_position + j + 1, current_line.Length - punkt_position - j - 1) 'ohne leerschlag
 						Else
 							If j > 0 Then
@@ -151,9 +151,9 @@ Public Partial Class MainForm
 						' The last line gets no line break, so the output does not end with an
 						' empty line.
 						If i < lines.Length - 1 Then 'fügt einen zeilenumbruch ein, falls dies nicht die letzte Zeile ist
-							neuer_text = neuer_text & "<RX " & current_buchnummer & "." & current_kapitelnummer & "." & k & ">" & vers_text & vbNewLine 'fügt den Neuen Vers ein
+							neuer_text = neuer_text & "<RX " & current_buchnummer & "." & current_kapitelnummer & "." & current_versnummer & ">" & vers_text & vbNewLine 'fügt den Neuen Vers ein
 						Else
-							neuer_text = neuer_text & "<RX " & current_buchnummer & "." & current_kapitelnummer & "." & k & ">" & vers_text 'fügt den Neuen Vers ein
+							neuer_text = neuer_text & "<RX " & current_buchnummer & "." & current_kapitelnummer & "." & current_versnummer & ">" & vers_text 'fügt den Neuen Vers ein
 						End If
 					Catch mess As SystemException
 						MessageBox.Show("Programmdurchlauf nicht möglich, Fehler bei der Eingabesyntax - wahrscheinlich wurde ein Punkt vergessen", mess.Message)
